@@ -364,11 +364,11 @@ a:
         col2 = cc
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        MsgBox(Label5.Text, vbRtlReading + vbMsgBoxRight + vbInformation, "راهنما")
+        MsgBox(Label5.Text, vbMsgBoxRtlReading + vbMsgBoxRight + vbInformation, "راهنما")
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        MsgBox(Label6.Text, vbRtlReading + vbMsgBoxRight + vbInformation, "درباره ...")
+        MsgBox(Label6.Text, vbMsgBoxRtlReading + vbMsgBoxRight + vbInformation, "درباره ...")
     End Sub
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
@@ -382,15 +382,15 @@ a:
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Clipboard.SetText rejects an empty string, so empty text is caught here first.
         If textbox1.Text = "" Then
-            MsgBox("کدی وجود ندارد!", vbRtlReading + vbMsgBoxRight + vbCritical + vbQuestion, "خالی")
+            MsgBox("کدی وجود ندارد!", vbMsgBoxRtlReading + vbMsgBoxRight + vbCritical + vbQuestion, "خالی")
         Else
             Clipboard.SetText(textbox1.Text)
-            MsgBox("کد مورد نظر با موفقیت کپی شد", vbRtlReading + vbMsgBoxRight + vbCritical + vbQuestion, "کپی")
+            MsgBox("کد مورد نظر با موفقیت کپی شد", vbMsgBoxRtlReading + vbMsgBoxRight + vbCritical + vbQuestion, "کپی")
         End If
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim mm As MsgBoxResult
-        mm = MsgBox("آیا از خروج اطمینان دارید؟", vbRtlReading + vbMsgBoxRight + vbQuestion + vbYesNo, "خروج")
+        mm = MsgBox("آیا از خروج اطمینان دارید؟", vbMsgBoxRtlReading + vbMsgBoxRight + vbQuestion + vbYesNo, "خروج")
         ' End stops the process at once, without raising the form's closing events.
         If mm = vbYes Then
             End
