@@ -27,8 +27,8 @@ Public Class Form1
     Dim cc1
     Dim d2
     Dim x2
-    Dim c1
-    Dim c2
+    Dim c1 = Drawing.Color.Black
+    Dim c2 = Drawing.Color.Black
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If Color1.ShowDialog = Windows.Forms.DialogResult.OK Then
             Label1.ForeColor = Color1.Color
@@ -244,8 +244,8 @@ a:
         col = cc
     End Sub
     Private Sub baresi1()
-        ' c1 is Nothing until Button2 picks a colour. Errors are ignored here so code generation
-        ' carries on.
+        ' c1 is black, as the preview shows it, until Button2 picks a colour. Errors are ignored
+        ' here so code generation carries on.
         On Error Resume Next
         If Mid(c1.ToString, 1, 9) = "Color [A=" Then
             rgbb1()
