@@ -385,7 +385,7 @@ a:
             MsgBox("کدی وجود ندارد!", vbMsgBoxRtlReading + vbMsgBoxRight + vbCritical + vbQuestion, "خالی")
         Else
             Clipboard.SetText(textbox1.Text)
-            MsgBox("کد مورد نظر با موفقیت کپی شد", vbMsgBoxRtlReading + vbMsgBoxRight + vbCritical + vbQuestion, "کپی")
+            MsgBox("کد مورد نظر با موفقیت کپی شد", vbMsgBoxRtlReading + vbMsgBoxRight + vbInformation, "کپی")
         End If
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
