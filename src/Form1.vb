@@ -130,14 +130,14 @@ Public Class Form1
             textbox1.Text &= "If Label1.Visible = True Then " & vbNewLine & "Label1.Hide()" & vbNewLine & "Else" & vbNewLine
             baresi1()
             baresi2()
-            ' rg1 and rg2 are each 0 or 1, so exactly one of the four branches runs; GoTo a skips
-            ' the others.
+            ' rg1 and rg2 are each 0 or 1, so exactly one of the four branches runs; GoTo
+            ' WriteInterval skips the others.
             If rg1 = 1 And rg2 = 1 Then
                 textbox1.Text &= "If Label1.ForeColor = Color.FromArgb(" & aa1 & "," & rrr1 & "," & gg1 & "," & bb1 & ") Then" & vbNewLine
                 textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aaa1 & "," & rrrr1 & "," & ggg1 & "," & bbb1 & ")" & vbNewLine
                 textbox1.Text &= " Label1.Show()" & vbNewLine & "Else" & vbNewLine
                 textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aa1 & "," & rrr1 & "," & gg1 & "," & bb1 & ")" & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
-                GoTo a
+                GoTo WriteInterval
             End If
             If rg1 = 1 And rg2 = 0 Then
                 colo2()
@@ -145,7 +145,7 @@ Public Class Form1
                 textbox1.Text &= "Label1.ForeColor = Color." & col2 & vbNewLine
                 textbox1.Text &= " Label1.Show()" & vbNewLine & "Else" & vbNewLine
                 textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aa1 & "," & rrr1 & "," & gg1 & "," & bb1 & ")" & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
-                GoTo a
+                GoTo WriteInterval
             End If
             If rg1 = 0 And rg2 = 1 Then
                 colo1()
@@ -153,7 +153,7 @@ Public Class Form1
                 textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aaa1 & "," & rrrr1 & "," & ggg1 & "," & bbb1 & ")" & vbNewLine
                 textbox1.Text &= " Label1.Show()" & vbNewLine & "Else" & vbNewLine
                 textbox1.Text &= "Label1.ForeColor = Color." & col1 & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
-                GoTo a
+                GoTo WriteInterval
             End If
             If rg1 = 0 And rg2 = 0 Then
                 colo1()
@@ -162,10 +162,10 @@ Public Class Form1
                 textbox1.Text &= "Label1.ForeColor = Color." & col2 & vbNewLine
                 textbox1.Text &= " Label1.Show()" & vbNewLine & "Else" & vbNewLine
                 textbox1.Text &= "Label1.ForeColor = Color." & col1 & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
-                GoTo a
+                GoTo WriteInterval
             End If
         End If
-a:
+WriteInterval:
         ' Appended inside the generated sub, just before "End sub".
         textbox1.Text &= "Timer1.Interval=" & NumericUpDown1.Value
         textbox1.Text &= vbNewLine & "End sub" & vbNewLine
