@@ -1,21 +1,21 @@
 Public Class Form1
     Dim rg As Integer
-    Dim a1 As Integer
-    Dim rr1 As Integer
-    Dim g1 As Integer
-    Dim b1 As Integer
+    Dim alpha As Integer
+    Dim red As Integer
+    Dim green As Integer
+    Dim blue As Integer
     Dim q As Integer
     Dim q1 As Integer
-    Dim aa1 As Integer
-    Dim gg1 As Integer
-    Dim bb1 As Integer
-    Dim rrr1 As Integer
+    Dim alpha1 As Integer
+    Dim green1 As Integer
+    Dim blue1 As Integer
+    Dim red1 As Integer
     Dim rg1 As Integer
     Dim rg2 As Integer
-    Dim aaa1 As Integer
-    Dim rrrr1 As Integer
-    Dim ggg1 As Integer
-    Dim bbb1 As Integer
+    Dim alpha2 As Integer
+    Dim red2 As Integer
+    Dim green2 As Integer
+    Dim blue2 As Integer
     Dim col As String
     Dim col1 As String
     Dim col2 As String
@@ -115,7 +115,7 @@ Public Class Form1
             baresi()
             If rg = 1 Then
                 textbox1.Text &= "Color.FromArgb("
-                textbox1.Text &= a1 & "," & rr1 & "," & g1 & "," & b1 & ")" & vbNewLine
+                textbox1.Text &= alpha & "," & red & "," & green & "," & blue & ")" & vbNewLine
             Else
                 colo()
                 textbox1.Text &= "Color." & col & vbNewLine
@@ -133,24 +133,24 @@ Public Class Form1
             ' rg1 and rg2 are each 0 or 1, so exactly one of the four branches runs; GoTo
             ' WriteInterval skips the others.
             If rg1 = 1 And rg2 = 1 Then
-                textbox1.Text &= "If Label1.ForeColor = Color.FromArgb(" & aa1 & "," & rrr1 & "," & gg1 & "," & bb1 & ") Then" & vbNewLine
-                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aaa1 & "," & rrrr1 & "," & ggg1 & "," & bbb1 & ")" & vbNewLine
+                textbox1.Text &= "If Label1.ForeColor = Color.FromArgb(" & alpha1 & "," & red1 & "," & green1 & "," & blue1 & ") Then" & vbNewLine
+                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & alpha2 & "," & red2 & "," & green2 & "," & blue2 & ")" & vbNewLine
                 textbox1.Text &= " Label1.Show()" & vbNewLine & "Else" & vbNewLine
-                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aa1 & "," & rrr1 & "," & gg1 & "," & bb1 & ")" & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
+                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & alpha1 & "," & red1 & "," & green1 & "," & blue1 & ")" & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
                 GoTo WriteInterval
             End If
             If rg1 = 1 And rg2 = 0 Then
                 colo2()
-                textbox1.Text &= "If Label1.ForeColor = Color.FromArgb(" & aa1 & "," & rrr1 & "," & gg1 & "," & bb1 & ") Then" & vbNewLine
+                textbox1.Text &= "If Label1.ForeColor = Color.FromArgb(" & alpha1 & "," & red1 & "," & green1 & "," & blue1 & ") Then" & vbNewLine
                 textbox1.Text &= "Label1.ForeColor = Color." & col2 & vbNewLine
                 textbox1.Text &= " Label1.Show()" & vbNewLine & "Else" & vbNewLine
-                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aa1 & "," & rrr1 & "," & gg1 & "," & bb1 & ")" & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
+                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & alpha1 & "," & red1 & "," & green1 & "," & blue1 & ")" & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
                 GoTo WriteInterval
             End If
             If rg1 = 0 And rg2 = 1 Then
                 colo1()
                 textbox1.Text &= "If Label1.ForeColor = Color." & col1 & vbNewLine
-                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & aaa1 & "," & rrrr1 & "," & ggg1 & "," & bbb1 & ")" & vbNewLine
+                textbox1.Text &= "Label1.ForeColor = Color.FromArgb(" & alpha2 & "," & red2 & "," & green2 & "," & blue2 & ")" & vbNewLine
                 textbox1.Text &= " Label1.Show()" & vbNewLine & "Else" & vbNewLine
                 textbox1.Text &= "Label1.ForeColor = Color." & col1 & vbNewLine & "Label1.Show()" & vbNewLine & "End if" & vbNewLine & "End if" & vbNewLine
                 GoTo WriteInterval
@@ -182,8 +182,8 @@ WriteInterval:
         End If
     End Sub
     ''' <summary>
-    ''' Reads Color1.Color.ToString into a1, rr1, g1 and b1. An unnamed colour prints like "Color
-    ''' [A=255, R=10, G=20, B=30]", which gives 255, 10, 20 and 30.
+    ''' Reads Color1.Color.ToString into alpha, red, green and blue. An unnamed colour prints like
+    ''' "Color [A=255, R=10, G=20, B=30]", which gives 255, 10, 20 and 30.
     ''' </summary>
     Private Sub rgbb()
         q = 0
@@ -206,13 +206,13 @@ WriteInterval:
 
             Select Case q
                 Case 1
-                    a1 = Val(d)
+                    alpha = Val(d)
                 Case 2
-                    rr1 = Val(d)
+                    red = Val(d)
                 Case 3
-                    g1 = Val(d)
+                    green = Val(d)
                 Case 4
-                    b1 = Val(d)
+                    blue = Val(d)
             End Select
             ' Four passes, one per channel; i and q count in step.
             If i <= 3 Then
@@ -283,13 +283,13 @@ WriteInterval:
 
             Select Case q1
                 Case 1
-                    aa1 = Val(d1)
+                    alpha1 = Val(d1)
                 Case 2
-                    rrr1 = Val(d1)
+                    red1 = Val(d1)
                 Case 3
-                    gg1 = Val(d1)
+                    green1 = Val(d1)
                 Case 4
-                    bb1 = Val(d1)
+                    blue1 = Val(d1)
             End Select
             If i <= 3 Then
                 c = c + 3
@@ -321,13 +321,13 @@ WriteInterval:
 
             Select Case q2
                 Case 1
-                    aaa1 = Val(d2)
+                    alpha2 = Val(d2)
                 Case 2
-                    rrrr1 = Val(d2)
+                    red2 = Val(d2)
                 Case 3
-                    ggg1 = Val(d2)
+                    green2 = Val(d2)
                 Case 4
-                    bbb1 = Val(d2)
+                    blue2 = Val(d2)
 
             End Select
             If i <= 3 Then
